@@ -1,0 +1,4 @@
+Partial Class BasicCalc
+    Inherits System.Windows.Forms.Form
+
+End Class
