@@ -39,4 +39,14 @@ Namespace My
             End Get
         End Property
     End Class
+    
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute()>  _
+    Friend Module MySettingsProperty
+        
+        Friend ReadOnly Property Settings() As Global.New_Equation_Calculator_2101.My.MySettings
+            Get
+                Return Global.New_Equation_Calculator_2101.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace
