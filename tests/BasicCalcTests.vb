@@ -35,6 +35,15 @@ Public Class BasicCalcTests
     End Function
 
     ''' <summary>
+    ''' Puts x and y in a pair of boxes and clicks the button that works on them.
+    ''' </summary>
+    Private Shared Sub CalculatePair(ByVal view As BasicCalc, ByVal button As String, ByVal first As String, ByVal x As String, ByVal second As String, ByVal y As String)
+        view.Controls(first).Text = x
+        view.Controls(second).Text = y
+        Click(view, button)
+    End Sub
+
+    ''' <summary>
     ''' Puts each box's and result's own name in it, so that a copy shows where its text came from.
     ''' </summary>
     Private Shared Sub FillWithNames(ByVal view As BasicCalc)
@@ -76,9 +85,7 @@ Public Class BasicCalcTests
     <InlineData("btnCdividedbyD", "tbxC", "tbxD", "617.25")>
     Public Sub PairButtonsRewriteTheBoxesAndShowTheResult(ByVal button As String, ByVal first As String, ByVal second As String, ByVal expected As String)
         Using view = Shown()
-            view.Controls(first).Text = "1234.5"
-            view.Controls(second).Text = "2.000"
-            Click(view, button)
+            CalculatePair(view, button, first, "1234.5", second, "2.000")
             Assert.Equal("1,234.5", view.Controls(first).Text)
             Assert.Equal("2", view.Controls(second).Text)
             Assert.Equal(expected, view.Controls(button).Text)
@@ -100,21 +107,18 @@ Public Class BasicCalcTests
     End Sub
 
     <Theory>
-    <InlineData("btnAaddB", "1E+23", "0", "1E+23")>
-    <InlineData("btnAaddB", "9E+22", "0", "90,000,000,000,000,000,000,000")>
-    <InlineData("btnAminusB", "1E+23", "0", "1E+23")>
-    <InlineData("btnAtimesB", "1E+19", "1", "1E+19")>
-    <InlineData("btnAdividedbyB", "1E+19", "1", "1E+19")>
-    <InlineData("btnCaddD", "1E+19", "0", "1E+19")>
-    <InlineData("btnCminusD", "1E+19", "0", "1E+19")>
-    <InlineData("btnCtimesD", "1E+19", "1", "1E+19")>
-    <InlineData("btnCdividedbyD", "1E+19", "1", "1E+19")>
-    Public Sub ResultsTurnScientificFromTheirThreshold(ByVal button As String, ByVal x As String, ByVal y As String, ByVal expected As String)
+    <InlineData("btnAaddB", "tbxA", "1E+23", "tbxB", "0", "1E+23")>
+    <InlineData("btnAaddB", "tbxA", "9E+22", "tbxB", "0", "90,000,000,000,000,000,000,000")>
+    <InlineData("btnAminusB", "tbxA", "1E+23", "tbxB", "0", "1E+23")>
+    <InlineData("btnAtimesB", "tbxA", "1E+19", "tbxB", "1", "1E+19")>
+    <InlineData("btnAdividedbyB", "tbxA", "1E+19", "tbxB", "1", "1E+19")>
+    <InlineData("btnCaddD", "tbxC", "1E+19", "tbxD", "0", "1E+19")>
+    <InlineData("btnCminusD", "tbxC", "1E+19", "tbxD", "0", "1E+19")>
+    <InlineData("btnCtimesD", "tbxC", "1E+19", "tbxD", "1", "1E+19")>
+    <InlineData("btnCdividedbyD", "tbxC", "1E+19", "tbxD", "1", "1E+19")>
+    Public Sub ResultsTurnScientificFromTheirThreshold(ByVal button As String, ByVal first As String, ByVal x As String, ByVal second As String, ByVal y As String, ByVal expected As String)
         Using view = Shown()
-            Dim pair = If(button.Contains("A"), {"tbxA", "tbxB"}, {"tbxC", "tbxD"})
-            view.Controls(pair(0)).Text = x
-            view.Controls(pair(1)).Text = y
-            Click(view, button)
+            CalculatePair(view, button, first, x, second, y)
             Assert.Equal(expected, view.Controls(button).Text)
         End Using
     End Sub
