@@ -42,9 +42,9 @@ Partial Public Class BasicCalc
             End If
 
         Catch ex As Exception
-            ' A message appears only when a box is empty. Any other parse failure, such as
-            ' letters, ends here silently and leaves the button's previous result in place.
-            If tbxA.Text = "" Or tbxB.Text = "" Then
+            ' A box that is empty or holds no number, such as letters, gets a message. The
+            ' button's previous result stays in place.
+            If Not IsNumeric(tbxA.Text) Or Not IsNumeric(tbxB.Text) Then
                 MsgBox("You must enter a number in Window A and Window B.", MsgBoxStyle.OkOnly)
             End If
         Finally
@@ -72,7 +72,7 @@ Partial Public Class BasicCalc
             End If
 
         Catch ex As Exception
-            If tbxA.Text = "" Or tbxB.Text = "" Then
+            If Not IsNumeric(tbxA.Text) Or Not IsNumeric(tbxB.Text) Then
                 MsgBox("You must enter a number in Window A and Window B.", MsgBoxStyle.OkOnly)
 
             End If
@@ -102,7 +102,7 @@ Partial Public Class BasicCalc
             End If
 
         Catch ex As Exception
-            If tbxC.Text = "" Or tbxD.Text = "" Then
+            If Not IsNumeric(tbxC.Text) Or Not IsNumeric(tbxD.Text) Then
                 MsgBox("You must enter a number in Window C and Window D.", MsgBoxStyle.OkOnly)
 
             End If
@@ -129,7 +129,7 @@ Partial Public Class BasicCalc
             End If
 
         Catch ex As Exception
-            If tbxC.Text = "" Or tbxD.Text = "" Then
+            If Not IsNumeric(tbxC.Text) Or Not IsNumeric(tbxD.Text) Then
                 MsgBox("You must enter a number in Window C and Window D.", MsgBoxStyle.OkOnly)
 
             End If
@@ -160,7 +160,7 @@ Partial Public Class BasicCalc
             End If
 
         Catch ex As Exception
-            If tbxA.Text = "" Or tbxB.Text = "" Then
+            If Not IsNumeric(tbxA.Text) Or Not IsNumeric(tbxB.Text) Then
                 MsgBox("You must enter a number in Window A and Window B.", MsgBoxStyle.OkOnly)
 
             End If
@@ -200,7 +200,7 @@ Partial Public Class BasicCalc
             End If
 
         Catch ex As Exception
-            If tbxA.Text = "" Or tbxB.Text = "" Then
+            If Not IsNumeric(tbxA.Text) Or Not IsNumeric(tbxB.Text) Then
                 MsgBox("You must enter a number in Window A and Window B.", MsgBoxStyle.OkOnly)
 
             End If
@@ -229,7 +229,7 @@ Partial Public Class BasicCalc
             End If
 
         Catch ex As Exception
-            If tbxC.Text = "" Or tbxD.Text = "" Then
+            If Not IsNumeric(tbxC.Text) Or Not IsNumeric(tbxD.Text) Then
                 MsgBox("You must enter a number in Window C and Window D.", MsgBoxStyle.OkOnly)
 
             End If
@@ -265,7 +265,7 @@ Partial Public Class BasicCalc
             End If
 
         Catch ex As Exception
-            If tbxC.Text = "" Or tbxD.Text = "" Then
+            If Not IsNumeric(tbxC.Text) Or Not IsNumeric(tbxD.Text) Then
                 MsgBox("You must enter a number in Window C and Window D.", MsgBoxStyle.OkOnly)
 
             End If
@@ -293,9 +293,8 @@ Partial Public Class BasicCalc
             End If
 
         Catch ex As Exception
-            ' Only an empty box gets a message. Unparsable text is ignored and the old result
-            ' stays.
-            If tbxA.Text = "" Then
+            ' An empty or unparsable box gets a message, and the old result stays.
+            If Not IsNumeric(tbxA.Text) Then
                 MsgBox("You must enter a number in Window A.", MsgBoxStyle.OkOnly)
             End If
         Finally
@@ -323,7 +322,7 @@ Partial Public Class BasicCalc
             End If
 
         Catch ex As Exception
-            If tbxA.Text = "" Then
+            If Not IsNumeric(tbxA.Text) Then
                 MsgBox("You must enter a number in Window A.", MsgBoxStyle.OkOnly)
             End If
         Finally
@@ -347,7 +346,7 @@ Partial Public Class BasicCalc
             End If
 
         Catch ex As Exception
-            If tbxC.Text = "" Then
+            If Not IsNumeric(tbxC.Text) Then
                 MsgBox("You must enter a number in Window C.", MsgBoxStyle.OkOnly)
             End If
         Finally
@@ -374,7 +373,7 @@ Partial Public Class BasicCalc
             End If
 
         Catch ex As Exception
-            If tbxC.Text = "" Then
+            If Not IsNumeric(tbxC.Text) Then
                 MsgBox("You must enter a number in Window C.", MsgBoxStyle.OkOnly)
 
             End If

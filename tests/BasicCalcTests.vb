@@ -138,13 +138,13 @@ Public Class BasicCalcTests
     End Sub
 
     <Fact>
-    Public Sub LettersLeaveTheOldResultWithoutAMessage()
+    Public Sub LettersShowAMessageAndLeaveTheOldResult()
         Using view = Shown()
             view.tbxA.Text = "1234.5"
             view.tbxB.Text = "2"
             Click(view, "btnAaddB")
             view.tbxB.Text = "abc"
-            Assert.Null(Click(view, "btnAaddB"))
+            Assert.NotNull(Click(view, "btnAaddB"))
             Assert.Equal("1,236.5", view.btnAaddB.Text)
             Assert.Equal("abc", view.tbxB.Text)
         End Using
