@@ -1,4 +1,0 @@
-Partial Class BasicCalc
-    Inherits System.Windows.Forms.Form
-
-End Class
