@@ -42,10 +42,9 @@ Partial Public Class BasicCalc
     End Sub
 
     ''' <summary>
-    ''' This handler and the other ButtonN handlers below copy a result caption into tbxD. The name
-    ''' of each handler's source button is in its body, not in the handler name.
+    ''' This handler and the other ...copyD handlers below copy a result caption into tbxD.
     ''' </summary>
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub AaddBcopyD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AaddBcopyD.Click
         Me.tbxD.Text = Me.btnAaddB.Text
     End Sub
 
@@ -61,7 +60,7 @@ Partial Public Class BasicCalc
         Me.tbxC.Text = Me.btnAminusB.Text
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+    Private Sub AminusBcopyD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AminusBcopyD.Click
         Me.tbxD.Text = Me.btnAminusB.Text
     End Sub
 
@@ -77,7 +76,7 @@ Partial Public Class BasicCalc
         Me.tbxC.Text = Me.btnCaddD.Text
     End Sub
 
-    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+    Private Sub CaddDcopyD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CaddDcopyD.Click
         Me.tbxD.Text = Me.btnCaddD.Text
     End Sub
 
@@ -96,7 +95,7 @@ Partial Public Class BasicCalc
     ''' <summary>
     ''' Copies the C - D result caption into tbxD.
     ''' </summary>
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
+    Private Sub CminusDcopyD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CminusDcopyD.Click
         Me.tbxD.Text = Me.btnCminusD.Text
     End Sub
 
@@ -112,7 +111,7 @@ Partial Public Class BasicCalc
         Me.tbxC.Text = Me.btnAtimesB.Text
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+    Private Sub AtimesBcopyD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AtimesBcopyD.Click
         Me.tbxD.Text = Me.btnAtimesB.Text
     End Sub
 
@@ -132,7 +131,7 @@ Partial Public Class BasicCalc
     ''' Copies the A / B caption exactly as shown, including whatever the caption holds after a
     ''' division by zero.
     ''' </summary>
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+    Private Sub AdividedbyBcopyD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AdividedbyBcopyD.Click
         Me.tbxD.Text = Me.btnAdividedbyB.Text
     End Sub
 
@@ -148,7 +147,7 @@ Partial Public Class BasicCalc
         Me.tbxC.Text = Me.btnCtimesD.Text
     End Sub
 
-    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
+    Private Sub CtimesDcopyD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CtimesDcopyD.Click
         Me.tbxD.Text = Me.btnCtimesD.Text
     End Sub
 
@@ -168,7 +167,7 @@ Partial Public Class BasicCalc
     ''' Copies the C / D caption exactly as shown, including whatever the caption holds after a
     ''' division by zero.
     ''' </summary>
-    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
+    Private Sub CdividedbyDcopyD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CdividedbyDcopyD.Click
         Me.tbxD.Text = Me.btnCdividedbyD.Text
     End Sub
 
@@ -184,7 +183,7 @@ Partial Public Class BasicCalc
         Me.tbxC.Text = Me.btnSquareA.Text
     End Sub
 
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+    Private Sub AsquaredCopyD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AsquaredCopyD.Click
         Me.tbxD.Text = Me.btnSquareA.Text
     End Sub
 
@@ -204,7 +203,7 @@ Partial Public Class BasicCalc
         Me.tbxC.Text = Me.btnSqrtA.Text
     End Sub
 
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+    Private Sub SqrtAcopyD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SqrtAcopyD.Click
         Me.tbxD.Text = Me.btnSqrtA.Text
     End Sub
 
@@ -220,7 +219,7 @@ Partial Public Class BasicCalc
         Me.tbxC.Text = Me.btnSquareC.Text
     End Sub
 
-    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
+    Private Sub CsquaredCopyD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CsquaredCopyD.Click
         Me.tbxD.Text = Me.btnSquareC.Text
     End Sub
 
@@ -240,7 +239,7 @@ Partial Public Class BasicCalc
         Me.tbxC.Text = Me.btnSqrtC.Text
     End Sub
 
-    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
+    Private Sub SqrtCcopyD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SqrtCcopyD.Click
         Me.tbxD.Text = Me.btnSqrtC.Text
     End Sub
 

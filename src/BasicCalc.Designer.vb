@@ -102,18 +102,18 @@ Partial Class BasicCalc
     Friend WithEvents SqrtCcopyC As System.Windows.Forms.Button
     Friend WithEvents AcopyD As System.Windows.Forms.Button
     Friend WithEvents BcopyD As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
-    Friend WithEvents Button3 As System.Windows.Forms.Button
-    Friend WithEvents Button4 As System.Windows.Forms.Button
-    Friend WithEvents Button5 As System.Windows.Forms.Button
-    Friend WithEvents Button6 As System.Windows.Forms.Button
-    Friend WithEvents Button7 As System.Windows.Forms.Button
-    Friend WithEvents Button8 As System.Windows.Forms.Button
-    Friend WithEvents Button9 As System.Windows.Forms.Button
-    Friend WithEvents Button10 As System.Windows.Forms.Button
-    Friend WithEvents Button11 As System.Windows.Forms.Button
-    Friend WithEvents Button12 As System.Windows.Forms.Button
-    Friend WithEvents Button13 As System.Windows.Forms.Button
+    Friend WithEvents AaddBcopyD As System.Windows.Forms.Button
+    Friend WithEvents AminusBcopyD As System.Windows.Forms.Button
+    Friend WithEvents AtimesBcopyD As System.Windows.Forms.Button
+    Friend WithEvents AdividedbyBcopyD As System.Windows.Forms.Button
+    Friend WithEvents AsquaredCopyD As System.Windows.Forms.Button
+    Friend WithEvents SqrtAcopyD As System.Windows.Forms.Button
+    Friend WithEvents CaddDcopyD As System.Windows.Forms.Button
+    Friend WithEvents CminusDcopyD As System.Windows.Forms.Button
+    Friend WithEvents CdividedbyDcopyD As System.Windows.Forms.Button
+    Friend WithEvents SqrtCcopyD As System.Windows.Forms.Button
+    Friend WithEvents CtimesDcopyD As System.Windows.Forms.Button
+    Friend WithEvents CsquaredCopyD As System.Windows.Forms.Button
     Friend WithEvents CcopyA As System.Windows.Forms.Button
     Friend WithEvents DcopyA As System.Windows.Forms.Button
     Friend WithEvents AaddBCopyA As System.Windows.Forms.Button

@@ -87,18 +87,18 @@ Partial Class BasicCalc
         Me.SqrtCcopyC = New System.Windows.Forms.Button()
         Me.AcopyD = New System.Windows.Forms.Button()
         Me.BcopyD = New System.Windows.Forms.Button()
-        Me.Button2 = New System.Windows.Forms.Button()
-        Me.Button3 = New System.Windows.Forms.Button()
-        Me.Button4 = New System.Windows.Forms.Button()
-        Me.Button5 = New System.Windows.Forms.Button()
-        Me.Button6 = New System.Windows.Forms.Button()
-        Me.Button7 = New System.Windows.Forms.Button()
-        Me.Button8 = New System.Windows.Forms.Button()
-        Me.Button9 = New System.Windows.Forms.Button()
-        Me.Button10 = New System.Windows.Forms.Button()
-        Me.Button11 = New System.Windows.Forms.Button()
-        Me.Button12 = New System.Windows.Forms.Button()
-        Me.Button13 = New System.Windows.Forms.Button()
+        Me.AaddBcopyD = New System.Windows.Forms.Button()
+        Me.AminusBcopyD = New System.Windows.Forms.Button()
+        Me.AtimesBcopyD = New System.Windows.Forms.Button()
+        Me.AdividedbyBcopyD = New System.Windows.Forms.Button()
+        Me.AsquaredCopyD = New System.Windows.Forms.Button()
+        Me.SqrtAcopyD = New System.Windows.Forms.Button()
+        Me.CaddDcopyD = New System.Windows.Forms.Button()
+        Me.CminusDcopyD = New System.Windows.Forms.Button()
+        Me.CdividedbyDcopyD = New System.Windows.Forms.Button()
+        Me.SqrtCcopyD = New System.Windows.Forms.Button()
+        Me.CtimesDcopyD = New System.Windows.Forms.Button()
+        Me.CsquaredCopyD = New System.Windows.Forms.Button()
         Me.CcopyA = New System.Windows.Forms.Button()
         Me.DcopyA = New System.Windows.Forms.Button()
         Me.AaddBCopyA = New System.Windows.Forms.Button()
@@ -1035,161 +1035,161 @@ Partial Class BasicCalc
                 "letter on this button.")
         Me.BcopyD.UseVisualStyleBackColor = False
         '
-        'Button2
+        'AaddBcopyD
         '
-        Me.Button2.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.Button2.Location = New System.Drawing.Point(157, 192)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(16, 23)
-        Me.Button2.TabIndex = 79
-        Me.Button2.TabStop = False
-        Me.Button2.Text = "D"
-        Me.ToolTipBasic.SetToolTip(Me.Button2, "Press this button to copy the answer displayed on the associated function button " & _
+        Me.AaddBcopyD.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.AaddBcopyD.Location = New System.Drawing.Point(157, 192)
+        Me.AaddBcopyD.Name = "AaddBcopyD"
+        Me.AaddBcopyD.Size = New System.Drawing.Size(16, 23)
+        Me.AaddBcopyD.TabIndex = 79
+        Me.AaddBcopyD.TabStop = False
+        Me.AaddBcopyD.Text = "D"
+        Me.ToolTipBasic.SetToolTip(Me.AaddBcopyD, "Press this button to copy the answer displayed on the associated function button " & _
                 "into the designated input window.")
-        Me.Button2.UseVisualStyleBackColor = False
+        Me.AaddBcopyD.UseVisualStyleBackColor = False
         '
-        'Button3
+        'AminusBcopyD
         '
-        Me.Button3.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.Button3.Location = New System.Drawing.Point(336, 192)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(16, 23)
-        Me.Button3.TabIndex = 80
-        Me.Button3.TabStop = False
-        Me.Button3.Text = "D"
-        Me.ToolTipBasic.SetToolTip(Me.Button3, "Press this button to copy the answer displayed on the associated function button " & _
+        Me.AminusBcopyD.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.AminusBcopyD.Location = New System.Drawing.Point(336, 192)
+        Me.AminusBcopyD.Name = "AminusBcopyD"
+        Me.AminusBcopyD.Size = New System.Drawing.Size(16, 23)
+        Me.AminusBcopyD.TabIndex = 80
+        Me.AminusBcopyD.TabStop = False
+        Me.AminusBcopyD.Text = "D"
+        Me.ToolTipBasic.SetToolTip(Me.AminusBcopyD, "Press this button to copy the answer displayed on the associated function button " & _
                 "into the designated input window.")
-        Me.Button3.UseVisualStyleBackColor = False
+        Me.AminusBcopyD.UseVisualStyleBackColor = False
         '
-        'Button4
+        'AtimesBcopyD
         '
-        Me.Button4.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.Button4.Location = New System.Drawing.Point(157, 279)
-        Me.Button4.Name = "Button4"
-        Me.Button4.Size = New System.Drawing.Size(16, 23)
-        Me.Button4.TabIndex = 81
-        Me.Button4.TabStop = False
-        Me.Button4.Text = "D"
-        Me.ToolTipBasic.SetToolTip(Me.Button4, "Press this button to copy the answer displayed on the associated function button " & _
+        Me.AtimesBcopyD.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.AtimesBcopyD.Location = New System.Drawing.Point(157, 279)
+        Me.AtimesBcopyD.Name = "AtimesBcopyD"
+        Me.AtimesBcopyD.Size = New System.Drawing.Size(16, 23)
+        Me.AtimesBcopyD.TabIndex = 81
+        Me.AtimesBcopyD.TabStop = False
+        Me.AtimesBcopyD.Text = "D"
+        Me.ToolTipBasic.SetToolTip(Me.AtimesBcopyD, "Press this button to copy the answer displayed on the associated function button " & _
                 "into the designated input window.")
-        Me.Button4.UseVisualStyleBackColor = False
+        Me.AtimesBcopyD.UseVisualStyleBackColor = False
         '
-        'Button5
+        'AdividedbyBcopyD
         '
-        Me.Button5.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.Button5.Location = New System.Drawing.Point(336, 279)
-        Me.Button5.Name = "Button5"
-        Me.Button5.Size = New System.Drawing.Size(16, 23)
-        Me.Button5.TabIndex = 82
-        Me.Button5.TabStop = False
-        Me.Button5.Text = "D"
-        Me.ToolTipBasic.SetToolTip(Me.Button5, "Press this button to copy the answer displayed on the associated function button " & _
+        Me.AdividedbyBcopyD.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.AdividedbyBcopyD.Location = New System.Drawing.Point(336, 279)
+        Me.AdividedbyBcopyD.Name = "AdividedbyBcopyD"
+        Me.AdividedbyBcopyD.Size = New System.Drawing.Size(16, 23)
+        Me.AdividedbyBcopyD.TabIndex = 82
+        Me.AdividedbyBcopyD.TabStop = False
+        Me.AdividedbyBcopyD.Text = "D"
+        Me.ToolTipBasic.SetToolTip(Me.AdividedbyBcopyD, "Press this button to copy the answer displayed on the associated function button " & _
                 "into the designated input window.")
-        Me.Button5.UseVisualStyleBackColor = False
+        Me.AdividedbyBcopyD.UseVisualStyleBackColor = False
         '
-        'Button6
+        'AsquaredCopyD
         '
-        Me.Button6.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.Button6.Location = New System.Drawing.Point(157, 372)
-        Me.Button6.Name = "Button6"
-        Me.Button6.Size = New System.Drawing.Size(16, 23)
-        Me.Button6.TabIndex = 83
-        Me.Button6.TabStop = False
-        Me.Button6.Text = "D"
-        Me.ToolTipBasic.SetToolTip(Me.Button6, "Press this button to copy the answer displayed on the associated function button " & _
+        Me.AsquaredCopyD.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.AsquaredCopyD.Location = New System.Drawing.Point(157, 372)
+        Me.AsquaredCopyD.Name = "AsquaredCopyD"
+        Me.AsquaredCopyD.Size = New System.Drawing.Size(16, 23)
+        Me.AsquaredCopyD.TabIndex = 83
+        Me.AsquaredCopyD.TabStop = False
+        Me.AsquaredCopyD.Text = "D"
+        Me.ToolTipBasic.SetToolTip(Me.AsquaredCopyD, "Press this button to copy the answer displayed on the associated function button " & _
                 "into the designated input window.")
-        Me.Button6.UseVisualStyleBackColor = False
+        Me.AsquaredCopyD.UseVisualStyleBackColor = False
         '
-        'Button7
+        'SqrtAcopyD
         '
-        Me.Button7.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.Button7.Location = New System.Drawing.Point(336, 372)
-        Me.Button7.Name = "Button7"
-        Me.Button7.Size = New System.Drawing.Size(16, 23)
-        Me.Button7.TabIndex = 84
-        Me.Button7.TabStop = False
-        Me.Button7.Text = "D"
-        Me.ToolTipBasic.SetToolTip(Me.Button7, "Press this button to copy the answer displayed on the associated function button " & _
+        Me.SqrtAcopyD.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.SqrtAcopyD.Location = New System.Drawing.Point(336, 372)
+        Me.SqrtAcopyD.Name = "SqrtAcopyD"
+        Me.SqrtAcopyD.Size = New System.Drawing.Size(16, 23)
+        Me.SqrtAcopyD.TabIndex = 84
+        Me.SqrtAcopyD.TabStop = False
+        Me.SqrtAcopyD.Text = "D"
+        Me.ToolTipBasic.SetToolTip(Me.SqrtAcopyD, "Press this button to copy the answer displayed on the associated function button " & _
                 "into the designated input window.")
-        Me.Button7.UseVisualStyleBackColor = False
+        Me.SqrtAcopyD.UseVisualStyleBackColor = False
         '
-        'Button8
+        'CaddDcopyD
         '
-        Me.Button8.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.Button8.Location = New System.Drawing.Point(548, 192)
-        Me.Button8.Name = "Button8"
-        Me.Button8.Size = New System.Drawing.Size(16, 23)
-        Me.Button8.TabIndex = 85
-        Me.Button8.TabStop = False
-        Me.Button8.Text = "D"
-        Me.ToolTipBasic.SetToolTip(Me.Button8, "Press this button to copy the answer displayed on the associated function button " & _
+        Me.CaddDcopyD.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.CaddDcopyD.Location = New System.Drawing.Point(548, 192)
+        Me.CaddDcopyD.Name = "CaddDcopyD"
+        Me.CaddDcopyD.Size = New System.Drawing.Size(16, 23)
+        Me.CaddDcopyD.TabIndex = 85
+        Me.CaddDcopyD.TabStop = False
+        Me.CaddDcopyD.Text = "D"
+        Me.ToolTipBasic.SetToolTip(Me.CaddDcopyD, "Press this button to copy the answer displayed on the associated function button " & _
                 "into the designated input window.")
-        Me.Button8.UseVisualStyleBackColor = False
+        Me.CaddDcopyD.UseVisualStyleBackColor = False
         '
-        'Button9
+        'CminusDcopyD
         '
-        Me.Button9.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.Button9.Location = New System.Drawing.Point(726, 192)
-        Me.Button9.Name = "Button9"
-        Me.Button9.Size = New System.Drawing.Size(16, 23)
-        Me.Button9.TabIndex = 86
-        Me.Button9.TabStop = False
-        Me.Button9.Text = "D"
-        Me.ToolTipBasic.SetToolTip(Me.Button9, "Press this button to copy the answer displayed on the associated function button " & _
+        Me.CminusDcopyD.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.CminusDcopyD.Location = New System.Drawing.Point(726, 192)
+        Me.CminusDcopyD.Name = "CminusDcopyD"
+        Me.CminusDcopyD.Size = New System.Drawing.Size(16, 23)
+        Me.CminusDcopyD.TabIndex = 86
+        Me.CminusDcopyD.TabStop = False
+        Me.CminusDcopyD.Text = "D"
+        Me.ToolTipBasic.SetToolTip(Me.CminusDcopyD, "Press this button to copy the answer displayed on the associated function button " & _
                 "into the designated input window.")
-        Me.Button9.UseVisualStyleBackColor = False
+        Me.CminusDcopyD.UseVisualStyleBackColor = False
         '
-        'Button10
+        'CdividedbyDcopyD
         '
-        Me.Button10.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.Button10.Location = New System.Drawing.Point(726, 279)
-        Me.Button10.Name = "Button10"
-        Me.Button10.Size = New System.Drawing.Size(16, 23)
-        Me.Button10.TabIndex = 87
-        Me.Button10.TabStop = False
-        Me.Button10.Text = "D"
-        Me.ToolTipBasic.SetToolTip(Me.Button10, "Press this button to copy the answer displayed on the associated function button " & _
+        Me.CdividedbyDcopyD.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.CdividedbyDcopyD.Location = New System.Drawing.Point(726, 279)
+        Me.CdividedbyDcopyD.Name = "CdividedbyDcopyD"
+        Me.CdividedbyDcopyD.Size = New System.Drawing.Size(16, 23)
+        Me.CdividedbyDcopyD.TabIndex = 87
+        Me.CdividedbyDcopyD.TabStop = False
+        Me.CdividedbyDcopyD.Text = "D"
+        Me.ToolTipBasic.SetToolTip(Me.CdividedbyDcopyD, "Press this button to copy the answer displayed on the associated function button " & _
                 "into the designated input window.")
-        Me.Button10.UseVisualStyleBackColor = False
+        Me.CdividedbyDcopyD.UseVisualStyleBackColor = False
         '
-        'Button11
+        'SqrtCcopyD
         '
-        Me.Button11.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.Button11.Location = New System.Drawing.Point(726, 372)
-        Me.Button11.Name = "Button11"
-        Me.Button11.Size = New System.Drawing.Size(16, 23)
-        Me.Button11.TabIndex = 88
-        Me.Button11.TabStop = False
-        Me.Button11.Text = "D"
-        Me.ToolTipBasic.SetToolTip(Me.Button11, "Press this button to copy the answer displayed on the associated function button " & _
+        Me.SqrtCcopyD.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.SqrtCcopyD.Location = New System.Drawing.Point(726, 372)
+        Me.SqrtCcopyD.Name = "SqrtCcopyD"
+        Me.SqrtCcopyD.Size = New System.Drawing.Size(16, 23)
+        Me.SqrtCcopyD.TabIndex = 88
+        Me.SqrtCcopyD.TabStop = False
+        Me.SqrtCcopyD.Text = "D"
+        Me.ToolTipBasic.SetToolTip(Me.SqrtCcopyD, "Press this button to copy the answer displayed on the associated function button " & _
                 "into the designated input window.")
-        Me.Button11.UseVisualStyleBackColor = False
+        Me.SqrtCcopyD.UseVisualStyleBackColor = False
         '
-        'Button12
+        'CtimesDcopyD
         '
-        Me.Button12.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.Button12.Location = New System.Drawing.Point(548, 279)
-        Me.Button12.Name = "Button12"
-        Me.Button12.Size = New System.Drawing.Size(16, 23)
-        Me.Button12.TabIndex = 89
-        Me.Button12.TabStop = False
-        Me.Button12.Text = "D"
-        Me.ToolTipBasic.SetToolTip(Me.Button12, "Press this button to copy the answer displayed on the associated function button " & _
+        Me.CtimesDcopyD.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.CtimesDcopyD.Location = New System.Drawing.Point(548, 279)
+        Me.CtimesDcopyD.Name = "CtimesDcopyD"
+        Me.CtimesDcopyD.Size = New System.Drawing.Size(16, 23)
+        Me.CtimesDcopyD.TabIndex = 89
+        Me.CtimesDcopyD.TabStop = False
+        Me.CtimesDcopyD.Text = "D"
+        Me.ToolTipBasic.SetToolTip(Me.CtimesDcopyD, "Press this button to copy the answer displayed on the associated function button " & _
                 "into the designated input window.")
-        Me.Button12.UseVisualStyleBackColor = False
+        Me.CtimesDcopyD.UseVisualStyleBackColor = False
         '
-        'Button13
+        'CsquaredCopyD
         '
-        Me.Button13.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.Button13.Location = New System.Drawing.Point(548, 372)
-        Me.Button13.Name = "Button13"
-        Me.Button13.Size = New System.Drawing.Size(16, 23)
-        Me.Button13.TabIndex = 90
-        Me.Button13.TabStop = False
-        Me.Button13.Text = "D"
-        Me.ToolTipBasic.SetToolTip(Me.Button13, "Press this button to copy the answer displayed on the associated function button " & _
+        Me.CsquaredCopyD.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.CsquaredCopyD.Location = New System.Drawing.Point(548, 372)
+        Me.CsquaredCopyD.Name = "CsquaredCopyD"
+        Me.CsquaredCopyD.Size = New System.Drawing.Size(16, 23)
+        Me.CsquaredCopyD.TabIndex = 90
+        Me.CsquaredCopyD.TabStop = False
+        Me.CsquaredCopyD.Text = "D"
+        Me.ToolTipBasic.SetToolTip(Me.CsquaredCopyD, "Press this button to copy the answer displayed on the associated function button " & _
                 "into the designated input window.")
-        Me.Button13.UseVisualStyleBackColor = False
+        Me.CsquaredCopyD.UseVisualStyleBackColor = False
         '
         'CcopyA
         '
@@ -1624,18 +1624,18 @@ Partial Class BasicCalc
         Me.Controls.Add(Me.AaddBCopyA)
         Me.Controls.Add(Me.DcopyA)
         Me.Controls.Add(Me.CcopyA)
-        Me.Controls.Add(Me.Button13)
-        Me.Controls.Add(Me.Button12)
-        Me.Controls.Add(Me.Button11)
-        Me.Controls.Add(Me.Button10)
-        Me.Controls.Add(Me.Button9)
-        Me.Controls.Add(Me.Button8)
-        Me.Controls.Add(Me.Button7)
-        Me.Controls.Add(Me.Button6)
-        Me.Controls.Add(Me.Button5)
-        Me.Controls.Add(Me.Button4)
-        Me.Controls.Add(Me.Button3)
-        Me.Controls.Add(Me.Button2)
+        Me.Controls.Add(Me.CsquaredCopyD)
+        Me.Controls.Add(Me.CtimesDcopyD)
+        Me.Controls.Add(Me.SqrtCcopyD)
+        Me.Controls.Add(Me.CdividedbyDcopyD)
+        Me.Controls.Add(Me.CminusDcopyD)
+        Me.Controls.Add(Me.CaddDcopyD)
+        Me.Controls.Add(Me.SqrtAcopyD)
+        Me.Controls.Add(Me.AsquaredCopyD)
+        Me.Controls.Add(Me.AdividedbyBcopyD)
+        Me.Controls.Add(Me.AtimesBcopyD)
+        Me.Controls.Add(Me.AminusBcopyD)
+        Me.Controls.Add(Me.AaddBcopyD)
         Me.Controls.Add(Me.BcopyD)
         Me.Controls.Add(Me.AcopyD)
         Me.Controls.Add(Me.SqrtCcopyC)

@@ -240,51 +240,51 @@ Public Class BasicCalcTests
     <InlineData("AaddBCopyA", "btnAaddB", "tbxA")>
     <InlineData("AaddBcopyB", "btnAaddB", "tbxB")>
     <InlineData("AaddBcopyC", "btnAaddB", "tbxC")>
-    <InlineData("Button2", "btnAaddB", "tbxD")>
+    <InlineData("AaddBcopyD", "btnAaddB", "tbxD")>
     <InlineData("AminusBcopyA", "btnAminusB", "tbxA")>
     <InlineData("AminusBcopyB", "btnAminusB", "tbxB")>
     <InlineData("AminusBcopyC", "btnAminusB", "tbxC")>
-    <InlineData("Button3", "btnAminusB", "tbxD")>
+    <InlineData("AminusBcopyD", "btnAminusB", "tbxD")>
     <InlineData("AtimesBcopyA", "btnAtimesB", "tbxA")>
     <InlineData("AtimesBcopyB", "btnAtimesB", "tbxB")>
     <InlineData("AtimesBcopyC", "btnAtimesB", "tbxC")>
-    <InlineData("Button4", "btnAtimesB", "tbxD")>
+    <InlineData("AtimesBcopyD", "btnAtimesB", "tbxD")>
     <InlineData("AdividedbyBcopyA", "btnAdividedbyB", "tbxA")>
     <InlineData("AdividedbyBcopyB", "btnAdividedbyB", "tbxB")>
     <InlineData("AdividedbyBcopyC", "btnAdividedbyB", "tbxC")>
-    <InlineData("Button5", "btnAdividedbyB", "tbxD")>
+    <InlineData("AdividedbyBcopyD", "btnAdividedbyB", "tbxD")>
     <InlineData("CaddDcopyA", "btnCaddD", "tbxA")>
     <InlineData("CaddDcopyB", "btnCaddD", "tbxB")>
     <InlineData("CaddDcopyC", "btnCaddD", "tbxC")>
-    <InlineData("Button8", "btnCaddD", "tbxD")>
+    <InlineData("CaddDcopyD", "btnCaddD", "tbxD")>
     <InlineData("CminusDcopyA", "btnCminusD", "tbxA")>
     <InlineData("CminusDcopyB", "btnCminusD", "tbxB")>
     <InlineData("CminusDcopyC", "btnCminusD", "tbxC")>
-    <InlineData("Button9", "btnCminusD", "tbxD")>
+    <InlineData("CminusDcopyD", "btnCminusD", "tbxD")>
     <InlineData("CtimesDcopyA", "btnCtimesD", "tbxA")>
     <InlineData("CtimesDcopyB", "btnCtimesD", "tbxB")>
     <InlineData("CtimesDcopyC", "btnCtimesD", "tbxC")>
-    <InlineData("Button12", "btnCtimesD", "tbxD")>
+    <InlineData("CtimesDcopyD", "btnCtimesD", "tbxD")>
     <InlineData("CdividedbyDcopyA", "btnCdividedbyD", "tbxA")>
     <InlineData("CdividedbyDcopyB", "btnCdividedbyD", "tbxB")>
     <InlineData("CdividedbyDcopyC", "btnCdividedbyD", "tbxC")>
-    <InlineData("Button10", "btnCdividedbyD", "tbxD")>
+    <InlineData("CdividedbyDcopyD", "btnCdividedbyD", "tbxD")>
     <InlineData("AsquaredCopyA", "btnSquareA", "tbxA")>
     <InlineData("AsquaredCopyB", "btnSquareA", "tbxB")>
     <InlineData("AsquaredCopyC", "btnSquareA", "tbxC")>
-    <InlineData("Button6", "btnSquareA", "tbxD")>
+    <InlineData("AsquaredCopyD", "btnSquareA", "tbxD")>
     <InlineData("SqrtAcopyA", "btnSqrtA", "tbxA")>
     <InlineData("SqrtAcopyB", "btnSqrtA", "tbxB")>
     <InlineData("SqrtAcopyC", "btnSqrtA", "tbxC")>
-    <InlineData("Button7", "btnSqrtA", "tbxD")>
+    <InlineData("SqrtAcopyD", "btnSqrtA", "tbxD")>
     <InlineData("CsquaredCopyA", "btnSquareC", "tbxA")>
     <InlineData("CsquaredCopyB", "btnSquareC", "tbxB")>
     <InlineData("CsquaredCopyC", "btnSquareC", "tbxC")>
-    <InlineData("Button13", "btnSquareC", "tbxD")>
+    <InlineData("CsquaredCopyD", "btnSquareC", "tbxD")>
     <InlineData("SqrtCcopyA", "btnSqrtC", "tbxA")>
     <InlineData("SqrtCcopyB", "btnSqrtC", "tbxB")>
     <InlineData("SqrtCcopyC", "btnSqrtC", "tbxC")>
-    <InlineData("Button11", "btnSqrtC", "tbxD")>
+    <InlineData("SqrtCcopyD", "btnSqrtC", "tbxD")>
     Public Sub CopyButtonsPutTheirSourceIntoTheirBox(ByVal button As String, ByVal source As String, ByVal target As String)
         Using view = Shown()
             FillWithNames(view)
