@@ -82,8 +82,8 @@ Partial Class BasicCalc
     Friend WithEvents lbl_C_squared As System.Windows.Forms.Label
     Friend WithEvents lbl_Sqrt_C As System.Windows.Forms.Label
     Friend WithEvents lbl_Copyright As System.Windows.Forms.Label
-    Friend WithEvents Label22 As System.Windows.Forms.Label
-    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents lblDate As System.Windows.Forms.Label
+    Friend WithEvents lblTime As System.Windows.Forms.Label
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents ToolTipBasic As System.Windows.Forms.ToolTip
     Friend WithEvents AcopyC As System.Windows.Forms.Button

@@ -67,8 +67,8 @@ Partial Class BasicCalc
         Me.lbl_C_squared = New System.Windows.Forms.Label()
         Me.lbl_Sqrt_C = New System.Windows.Forms.Label()
         Me.lbl_Copyright = New System.Windows.Forms.Label()
-        Me.Label22 = New System.Windows.Forms.Label()
-        Me.Label23 = New System.Windows.Forms.Label()
+        Me.lblDate = New System.Windows.Forms.Label()
+        Me.lblTime = New System.Windows.Forms.Label()
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.ToolTipBasic = New System.Windows.Forms.ToolTip(Me.components)
         Me.AcopyC = New System.Windows.Forms.Button()
@@ -795,25 +795,25 @@ Partial Class BasicCalc
         Me.lbl_Copyright.TabIndex = 60
         Me.lbl_Copyright.Text = " Copyright 2011 Jane Sample,  All Rights Reserved"
         '
-        'Label22
+        'lblDate
         '
-        Me.Label22.AutoSize = True
-        Me.Label22.ForeColor = System.Drawing.Color.Navy
-        Me.Label22.Location = New System.Drawing.Point(525, 412)
-        Me.Label22.Name = "Label22"
-        Me.Label22.Size = New System.Drawing.Size(30, 13)
-        Me.Label22.TabIndex = 61
-        Me.Label22.Text = "Date"
+        Me.lblDate.AutoSize = True
+        Me.lblDate.ForeColor = System.Drawing.Color.Navy
+        Me.lblDate.Location = New System.Drawing.Point(525, 412)
+        Me.lblDate.Name = "lblDate"
+        Me.lblDate.Size = New System.Drawing.Size(30, 13)
+        Me.lblDate.TabIndex = 61
+        Me.lblDate.Text = "Date"
         '
-        'Label23
+        'lblTime
         '
-        Me.Label23.AutoSize = True
-        Me.Label23.ForeColor = System.Drawing.Color.Navy
-        Me.Label23.Location = New System.Drawing.Point(668, 412)
-        Me.Label23.Name = "Label23"
-        Me.Label23.Size = New System.Drawing.Size(30, 13)
-        Me.Label23.TabIndex = 62
-        Me.Label23.Text = "Time" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
+        Me.lblTime.AutoSize = True
+        Me.lblTime.ForeColor = System.Drawing.Color.Navy
+        Me.lblTime.Location = New System.Drawing.Point(668, 412)
+        Me.lblTime.Name = "lblTime"
+        Me.lblTime.Size = New System.Drawing.Size(30, 13)
+        Me.lblTime.TabIndex = 62
+        Me.lblTime.Text = "Time" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
         '
         'Timer1
         '
@@ -1652,8 +1652,8 @@ Partial Class BasicCalc
         Me.Controls.Add(Me.AaddBcopyC)
         Me.Controls.Add(Me.BcopyC)
         Me.Controls.Add(Me.AcopyC)
-        Me.Controls.Add(Me.Label23)
-        Me.Controls.Add(Me.Label22)
+        Me.Controls.Add(Me.lblTime)
+        Me.Controls.Add(Me.lblDate)
         Me.Controls.Add(Me.lbl_Copyright)
         Me.Controls.Add(Me.lbl_Sqrt_C)
         Me.Controls.Add(Me.lbl_C_squared)

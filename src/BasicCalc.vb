@@ -10,8 +10,8 @@ Partial Public Class BasicCalc
 
         If Timer1.Interval = 1000 Then
             ' The "Long Date" and "Long Time" named formats follow the current regional settings.
-            Label22.Text = Format(Now, "Long Date")
-            Label23.Text = Format((Now), "Long Time")
+            lblDate.Text = Format(Now, "Long Date")
+            lblTime.Text = Format((Now), "Long Time")
         End If
     End Sub
     ''' <summary>

@@ -61,8 +61,8 @@ Public Class BasicCalcTests
                                   look.Stop()
                                   Dim main = Global.New_Equation_Calculator_2101.My.MyProject.Forms.BasicCalc
                                   If main.Visible Then shownTitle = main.Text
-                                  dateText = main.Label22.Text
-                                  timeText = main.Label23.Text
+                                  dateText = main.lblDate.Text
+                                  timeText = main.lblTime.Text
                                   main.Close()
                               End Sub
         look.Start()
