@@ -251,7 +251,7 @@ Partial Public Class BasicCalc
         NewKindofCalculator.Close()
     End Sub
 
-    Private Sub BasicCalculator_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub BasicCalc_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 
@@ -274,7 +274,7 @@ Partial Public Class BasicCalc
     ''' <summary>
     ''' Runs on user clicks and also when Checked is set in code, as in btnScientific_Click.
     ''' </summary>
-    Private Sub CheckBoxBasic_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxMain.CheckedChanged
+    Private Sub CheckBoxMain_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxMain.CheckedChanged
         If CheckBoxMain.Checked = True Then
             ' Active = True lets every tooltip set on ToolTipBasic appear again without
             ' reassigning any tooltip text.

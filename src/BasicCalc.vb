@@ -212,7 +212,7 @@ Partial Public Class BasicCalc
     ''' <summary>
     ''' Multiplies C and D, with a 1e19 scientific threshold.
     ''' </summary>
-    Private Sub btnCTimesD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCtimesD.Click
+    Private Sub btnCtimesD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCtimesD.Click
 
         Try
             Dim Cvalue, Dvalue As Double
@@ -304,7 +304,7 @@ Partial Public Class BasicCalc
     ''' <summary>
     ''' Takes the square root of A.
     ''' </summary>
-    Private Sub btnSqrRootA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSqrtA.Click
+    Private Sub btnSqrtA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSqrtA.Click
         Try
             Dim Avalue As Double
 
@@ -496,7 +496,7 @@ Partial Public Class BasicCalc
         btnCtimesD.Text = ""
     End Sub
 
-    Private Sub btn_ClearCdividebyD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearCdividebyD.Click
+    Private Sub btnClearCdividebyD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearCdividebyD.Click
         btnCdividedbyD.Text = ""
     End Sub
 
