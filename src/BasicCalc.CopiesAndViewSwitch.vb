@@ -259,9 +259,7 @@ Partial Public Class BasicCalc
     ''' Switches to the scientific calculator.
     ''' </summary>
     Private Sub btnScientific_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnScientific.Click
-        Dim ScientificCalc As New NewKindofCalculator
-        ' This shows the NewKindofCalculator instance, the same one that FormClosed closes. The
-        ' local ScientificCalc is not the window shown.
+        ' This shows the NewKindofCalculator default instance, the same one that FormClosed closes.
         NewKindofCalculator.Show()
         ' Setting Checked here raises CheckedChanged, which turns ToolTipBasic off before the
         ' window is hidden.

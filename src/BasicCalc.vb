@@ -11,7 +11,7 @@ Partial Public Class BasicCalc
         If Timer1.Interval = 1000 Then
             ' The "Long Date" and "Long Time" named formats follow the current regional settings.
             lblDate.Text = Format(Now, "Long Date")
-            lblTime.Text = Format((Now), "Long Time")
+            lblTime.Text = Format(Now, "Long Time")
         End If
     End Sub
     ''' <summary>
@@ -189,7 +189,7 @@ Partial Public Class BasicCalc
                 ' Double division by zero raises no exception; it gives Infinity or NaN. This
                 ' check is what puts a message on the button instead. The comparison is exact, so
                 ' a very small nonzero B still divides.
-                btnAdividedbyB.Text = ("No division by 0")
+                btnAdividedbyB.Text = "No division by 0"
             Else
                 Avalue = Avalue / Bvalue
                 If Avalue < Double.Parse("10000000000000000000.0") Then
@@ -254,7 +254,7 @@ Partial Public Class BasicCalc
             ' Without this check, D = 0 would show Infinity or NaN, because Double division does
             ' not throw.
             If Dvalue = 0 Then
-                btnCdividedbyD.Text = ("No division by 0.")
+                btnCdividedbyD.Text = "No division by 0."
             Else
                 Cvalue = Cvalue / Dvalue
                 If Cvalue < Double.Parse("10000000000000000000.0") Then
@@ -386,33 +386,24 @@ Partial Public Class BasicCalc
     ''' The four pi buttons each fill one box with the Double value of pi.
     ''' </summary>
     Private Sub btnPi1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPi1.Click
-        Dim Pic1 As Double
-        ' This literal equals Math.PI. ToString in .NET Framework shows 15 significant digits, so
-        ' the box gets 3.14159265358979.
-        Pic1 = 3.141592653589793
+        ' ToString in .NET Framework shows 15 significant digits, so the box gets 3.14159265358979.
 
         '3.14159265358979323846
 
-        tbxA.Text = Pic1.ToString
+        tbxA.Text = Math.PI.ToString
 
     End Sub
 
     Private Sub btnPi2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPi2.Click
-        Dim Pic2 As Double
-        Pic2 = 3.141592653589793
-        tbxB.Text = Pic2.ToString
+        tbxB.Text = Math.PI.ToString
     End Sub
 
     Private Sub btnPi3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPi3.Click
-        Dim Pic3 As Double
-        Pic3 = 3.141592653589793
-        tbxC.Text = Pic3.ToString
+        tbxC.Text = Math.PI.ToString
     End Sub
 
     Private Sub btnPi4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPi4.Click
-        Dim Pic4 As Double
-        Pic4 = 3.141592653589793
-        tbxD.Text = Pic4.ToString
+        tbxD.Text = Math.PI.ToString
     End Sub
 #End Region
 
