@@ -244,8 +244,8 @@ Partial Public Class BasicCalc
     End Sub
 
     ''' <summary>
-    ''' Closing this window also closes the NewKindofCalculator form instance, so the scientific
-    ''' calculator does not stay open by itself.
+    ''' Closing this window also closes the NewKindofCalculator form instance, so the Equation
+    ''' Calculator View does not stay open by itself.
     ''' </summary>
     Private Sub BasicCalc_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         NewKindofCalculator.Close()
@@ -256,7 +256,7 @@ Partial Public Class BasicCalc
     End Sub
 
     ''' <summary>
-    ''' Switches to the scientific calculator.
+    ''' Switches to the Equation Calculator View.
     ''' </summary>
     Private Sub btnScientific_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnScientific.Click
         ' This shows the NewKindofCalculator default instance, the same one that FormClosed closes.
@@ -264,8 +264,8 @@ Partial Public Class BasicCalc
         ' Setting Checked here raises CheckedChanged, which turns ToolTipBasic off before the
         ' window is hidden.
         Me.CheckBoxMain.Checked = False
-        ' Hide rather than Close. Closing would run BasicCalc_FormClosed and close the scientific
-        ' calculator that was just shown.
+        ' Hide rather than Close. Closing would run BasicCalc_FormClosed and close the Equation
+        ' Calculator View that was just shown.
         Me.Hide()
     End Sub
 
